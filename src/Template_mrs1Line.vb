@@ -1,0 +1,6 @@
+''' <summary>
+''' Cells and headers come from InitializeComponent in the designer partial.
+''' </summary>
+Public Class Template_mrs1Line
+
+End Class
