@@ -3,4 +3,8 @@
 ''' </summary>
 Public Class Template_mrs1Line
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 End Class

@@ -40,4 +40,38 @@ Public Class TemplateTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EntryTemplateHoldsCaptionedHeadersOverTheSameRow()
+        Using template As New H0404MT.Template_mrs1Line()
+            Assert.Equal(New Size(1004, 87), New Size(template.Width, template.Height))
+            Dim section = Assert.Single(template.ColumnHeaders)
+            Assert.Equal(47, section.Height)
+            Assert.Equal({"商品コード*", "商品名称", "部門*", "部門名称", "税区分", "取消",
+                          Nothing, "数量", "原単価", "原価金額 (税抜)", "売単価 (税抜)", "売上金額 ", Nothing},
+                         section.Cells.Select(Function(c) c.Value))
+            Assert.All(section.Cells.Take(6), Sub(c) Assert.Equal(0, c.Location.Y))
+            Assert.All(section.Cells.Skip(6).Take(6), Sub(c) Assert.Equal(24, c.Location.Y))
+            Assert.Equal(New Rectangle(0, 0, 31, 47), New Rectangle(section.Cells.Last().Location, section.Cells.Last().Size))
+            AssertTwoLineRow(template.Row)
+            Assert.IsType(Of LabelCell)(CellNamed(template.Row.Cells, "chkDelete"))
+        End Using
+    End Sub
+
+    ' The entry template's designer writes numbers where the detail template's writes names:
+    ' both must come out as the same settings.
+    <Fact>
+    Public Sub NumberedAndNamedDesignerSettingsMeanTheSame()
+        Using entry As New H0404MT.Template_mrs1Line(), detail As New H0404MT.Template_mrsMeisai()
+            Assert.Equal(detail.Row.Border.Outline, entry.Row.Border.Outline)
+            Assert.Equal(LineStyle.Dotted, entry.Row.Border.Outline.Style)
+            Dim entryJan = DirectCast(CellNamed(entry.Row.Cells, "JAN"), NumericUpDownCell)
+            Dim detailJan = DirectCast(CellNamed(detail.Row.Cells, "JAN"), NumericUpDownCell)
+            Assert.Equal(CellButtonVisibility.Always, entryJan.ShowSpinButton)
+            Assert.Equal(detailJan.ShowSpinButton, entryJan.ShowSpinButton)
+            Assert.Equal(detailJan.Style.ImeSentenceMode, entryJan.Style.ImeSentenceMode)
+            Assert.Equal(detailJan.Style.TextEffect, entryJan.Style.TextEffect)
+            Assert.Equal(detailJan.Style.Border.Top, entryJan.Style.Border.Top)
+        End Using
+    End Sub
+
 End Class
