@@ -52,6 +52,7 @@ Public Class TemplateTests
             Assert.All(section.Cells.Take(6), Sub(c) Assert.Equal(0, c.Location.Y))
             Assert.All(section.Cells.Skip(6).Take(6), Sub(c) Assert.Equal(24, c.Location.Y))
             Assert.Equal(New Rectangle(0, 0, 31, 47), New Rectangle(section.Cells.Last().Location, section.Cells.Last().Size))
+            Assert.All(section.Cells, Sub(c) Assert.NotEqual(c.Style.BackColor, c.Style.ForeColor))
             AssertTwoLineRow(template.Row)
             Assert.IsType(Of LabelCell)(CellNamed(template.Row.Cells, "chkDelete"))
         End Using
