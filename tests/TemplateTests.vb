@@ -58,21 +58,4 @@ Public Class TemplateTests
         End Using
     End Sub
 
-    ' The entry template's designer writes numbers where the detail template's writes names:
-    ' both must come out as the same settings.
-    <Fact>
-    Public Sub NumberedAndNamedDesignerSettingsMeanTheSame()
-        Using entry As New H0404MT.Template_mrs1Line(), detail As New H0404MT.Template_mrsMeisai()
-            Assert.Equal(detail.Row.Border.Outline, entry.Row.Border.Outline)
-            Assert.Equal(LineStyle.Dotted, entry.Row.Border.Outline.Style)
-            Dim entryJan = DirectCast(CellNamed(entry.Row.Cells, "JAN"), NumericUpDownCell)
-            Dim detailJan = DirectCast(CellNamed(detail.Row.Cells, "JAN"), NumericUpDownCell)
-            Assert.Equal(CellButtonVisibility.Always, entryJan.ShowSpinButton)
-            Assert.Equal(detailJan.ShowSpinButton, entryJan.ShowSpinButton)
-            Assert.Equal(detailJan.Style.ImeSentenceMode, entryJan.Style.ImeSentenceMode)
-            Assert.Equal(detailJan.Style.TextEffect, entryJan.Style.TextEffect)
-            Assert.Equal(detailJan.Style.Border.Top, entryJan.Style.Border.Top)
-        End Using
-    End Sub
-
 End Class

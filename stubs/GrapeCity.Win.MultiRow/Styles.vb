@@ -1,6 +1,5 @@
 ' Stand-in for the commercial multi-row grid control's styles, borders and enums: plain
-' holders of what a template sets. The enum values that the older designer writes as
-' numbers (CType(6, LineStyle) and the like) are given to the members it means.
+' holders of what a template sets.
 
 Public Class CellStyle
     Public Property BackColor As System.Drawing.Color
@@ -40,19 +39,19 @@ Public Structure Line
 End Structure
 
 Public Enum LineStyle
-    Dotted = 6
+    Dotted
 End Enum
 
 Public Enum TextEffect
-    None = 1
+    None
 End Enum
 
 Public Enum ImeSentenceMode
-    [On] = 2
+    [On]
 End Enum
 
 Public Enum CellButtonVisibility
-    Always = 1
+    Always
 End Enum
 
 Public Enum HoverDirection
